@@ -30,6 +30,7 @@ Partial Class Form1
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ヘルプHToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.使い方ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.バージョン情報ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mokuhyou = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
@@ -77,6 +78,9 @@ Partial Class Form1
         Me.tuiki = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Button10 = New System.Windows.Forms.Button
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.Button13 = New System.Windows.Forms.Button
         Me.MenuStrip1.SuspendLayout()
         Me.panejyaku.SuspendLayout()
         Me.Panel3.SuspendLayout()
@@ -144,7 +148,7 @@ Partial Class Form1
         '
         'ヘルプHToolStripMenuItem
         '
-        Me.ヘルプHToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.使い方ToolStripMenuItem})
+        Me.ヘルプHToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.使い方ToolStripMenuItem, Me.バージョン情報ToolStripMenuItem})
         Me.ヘルプHToolStripMenuItem.Name = "ヘルプHToolStripMenuItem"
         Me.ヘルプHToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
         Me.ヘルプHToolStripMenuItem.Text = "ヘルプ(&H)"
@@ -154,6 +158,12 @@ Partial Class Form1
         Me.使い方ToolStripMenuItem.Name = "使い方ToolStripMenuItem"
         Me.使い方ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
         Me.使い方ToolStripMenuItem.Text = "使い方(&U)"
+        '
+        'バージョン情報ToolStripMenuItem
+        '
+        Me.バージョン情報ToolStripMenuItem.Name = "バージョン情報ToolStripMenuItem"
+        Me.バージョン情報ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.バージョン情報ToolStripMenuItem.Text = "バージョン情報(&A)"
         '
         'mokuhyou
         '
@@ -602,6 +612,9 @@ Partial Class Form1
         Me.panel1.Controls.Add(Me.panemoku)
         Me.panel1.Controls.Add(Me.panejyaku)
         Me.panel1.Controls.Add(Me.da)
+        Me.panel1.Controls.Add(Me.Button4)
+        Me.panel1.Controls.Add(Me.Button5)
+        Me.panel1.Controls.Add(Me.Button13)
         Me.panel1.Location = New System.Drawing.Point(22, 180)
         Me.panel1.Name = "panel1"
         Me.panel1.Size = New System.Drawing.Size(551, 315)
@@ -647,6 +660,33 @@ Partial Class Form1
         Me.Button10.TabIndex = 9
         Me.Button10.Text = "練習メニュー"
         Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(267, 8)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(75, 23)
+        Me.Button4.TabIndex = 10
+        Me.Button4.Text = "レシーブ練習"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(348, 8)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(75, 23)
+        Me.Button5.TabIndex = 11
+        Me.Button5.Text = "反応練習"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button13
+        '
+        Me.Button13.Location = New System.Drawing.Point(429, 8)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(101, 23)
+        Me.Button13.TabIndex = 12
+        Me.Button13.Text = "筋力トレーニング"
+        Me.Button13.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -743,5 +783,9 @@ Partial Class Form1
     Friend WithEvents Bjd As System.Windows.Forms.Button
     Friend WithEvents Brremove As System.Windows.Forms.Button
     Friend WithEvents Bjremove As System.Windows.Forms.Button
+    Friend WithEvents バージョン情報ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
 
 End Class
