@@ -1,10 +1,10 @@
 Imports System.IO
 Public Class nikki
     ''' <summary>
-    ''' Set once per form instance in the current culture's date format; it prefixes every entry
+    ''' Set once per form instance as yyyy-MM-dd, with no path separator; it prefixes every entry
     ''' name.
     ''' </summary>
-    Dim day As String = Today
+    Dim day As String = Format(Today, "yyyy-MM-dd")
     Private Sub nikki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' hi.txt lists one entry name per line, each matching a file in data\nikki.
         Dim sr As New StreamReader(".\data\nikki\hi.txt")
