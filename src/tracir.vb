@@ -32,8 +32,8 @@ Public Class tracir
         End If
 
         ' Needs 0.bmp to 9.bmp in a pic folder under the working directory.
-        P1.Image = System.Drawing.Image.FromFile(".\pic\" & time1 & ".bmp")
-        P10.Image = System.Drawing.Image.FromFile(".\pic\" & time10 & ".bmp")
+        P1.Image = System.Drawing.Image.FromFile(IO.Path.Combine("pic", time1 & ".bmp"))
+        P10.Image = System.Drawing.Image.FromFile(IO.Path.Combine("pic", time10 & ".bmp"))
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
