@@ -6,7 +6,7 @@ Public Class DrillTests
 
     <Fact>
     Sub Receive_CuesLightBallMovesRallyCountGoesUp()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.Button4.PerformClick()
                    Dim receive = Global.sports.My.MyProject.Forms.form2
@@ -23,7 +23,7 @@ Public Class DrillTests
 
     <Fact>
     Sub Reaction_25RalliesWithResult_WrongDirectionCountsOneMiss()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.Button5.PerformClick()
                    Dim drill = Global.sports.My.MyProject.Forms.rec2
@@ -49,7 +49,7 @@ Public Class DrillTests
 
     <Fact>
     Sub Circuit_CountsDownFrom30_StopsOnStop_StartsAgainAt30()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    ' Digit n is drawn n + 1 pixels wide, so the shown number can be read back.
                    For n = 0 To 9
                        Using digit As New Bitmap(n + 1, 1)

@@ -10,7 +10,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Module Harness
 
-    Sub RunApp(body As Action(Of String))
+    Sub RunApp(body As Action)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "sports-" & Guid.NewGuid().ToString("N"))
         For Each folder In {"data", "pic"}
             Dim source As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, folder)
@@ -25,7 +25,7 @@ Module Harness
         Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
                                  Try
-                                     body(dir)
+                                     body()
                                  Catch ex As Exception
                                      failure = ex
                                  Finally

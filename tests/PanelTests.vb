@@ -3,7 +3,7 @@ Public Class PanelTests
 
     <Fact>
     Sub Goals_SetCopyBackAndRemove()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.Button2.PerformClick()
                    main.sinmoku.Text = "全国大会"
@@ -33,7 +33,7 @@ Public Class PanelTests
 
     <Fact>
     Sub WeakPoints_AddChangeMoveUpAndRemoveKeepDetailsAligned()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    For Each name In {"サーブ", "レシーブ", "スパイク"}
                        main.sinjyaku.Text = name
@@ -64,7 +64,7 @@ Public Class PanelTests
 
     <Fact>
     Sub PracticeMenu_AddWithMarksChangeMoveDownAndRemoveKeepDetailsAligned()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.Button10.PerformClick()
                    For Each entry In {(main.ier, "素振り"), (main.sotor, "ランニング"), (main.tar, "ストレッチ")}
@@ -93,7 +93,7 @@ Public Class PanelTests
 
     <Fact>
     Sub ClosingSavesDetailsAndGoalHistory_NextStartShowsThem()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.sinjyaku.Text = "サーブ"
                    main.Bjtuika.PerformClick()

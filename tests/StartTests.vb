@@ -2,7 +2,7 @@ Public Class StartTests
 
     <Fact>
     Sub FirstRunStoresTodayAndLoadsData_SecondRunStaysOpen()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    IO.File.WriteAllLines("data/jyakuten.txt", {"サーブ", "レシーブ"})
                    IO.File.WriteAllLines("data/ren-syu.txt", {"☆素振り"})
                    Dim main = StartMain()

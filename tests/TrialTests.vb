@@ -4,7 +4,7 @@ Public Class TrialTests
 
     <Fact>
     Sub ExpiredTrial_LocksAndShowsDialog2_CancelStoresNothing_WrongCodeStaysLocked()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim first As Date = Today.AddDays(-30)
                    Dim stored = {CStr(first.Year * 12 + 100), CStr(first.Month * 1234 + 100), CStr(first.Day * 4321 + 100)}
                    IO.File.WriteAllLines("data/kazu.txt", stored)

@@ -5,7 +5,7 @@ Public Class WindowTests
 
     <Fact>
     Sub FileEdit_SavedEditsAppearInForm1()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    IO.File.WriteAllLines("data/jyakuten.txt", {"サーブ", "レシーブ"})
                    Dim main = StartMain()
                    Dim shownText As String = Nothing
@@ -26,7 +26,7 @@ Public Class WindowTests
 
     <Fact>
     Sub Diary_WrittenEntryIsSavedListedAndReadBack()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.日記を書くToolStripMenuItem.PerformClick()
                    Dim diary = Global.sports.My.MyProject.Forms.nikki
@@ -48,7 +48,7 @@ Public Class WindowTests
 
     <Fact>
     Sub Calendar_AddsToEachListAndRemovesOnlyTheSelected()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.ToolStripMenuItem1.PerformClick()
                    Dim cal = Global.sports.My.MyProject.Forms.calender
@@ -77,7 +77,7 @@ Public Class WindowTests
 
     <Fact>
     Sub Help_EachTopicShowsItsFile()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.使い方ToolStripMenuItem.PerformClick()
                    Dim helpForm = Global.sports.My.MyProject.Forms.help
@@ -93,7 +93,7 @@ Public Class WindowTests
 
     <Fact>
     Sub Version_ShowsAssemblyTitleAndVersion()
-        RunApp(Sub(dir)
+        RunApp(Sub()
                    Dim main = StartMain()
                    main.バージョン情報ToolStripMenuItem.PerformClick()
                    Dim about = Global.sports.My.MyProject.Forms.AboutBox1
