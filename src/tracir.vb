@@ -25,6 +25,7 @@ Public Class tracir
             If time1 = 0 Then
                 If Check.Checked = True Then
                     '音を鳴らす
+                    Beep()
                 End If
                 time10 = 3
                 time1 = 0
