@@ -256,7 +256,7 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmtuiki.Click
         tuikiran.Text = tuiki.Text
-        mokulis.SelectedIndex = 0
+        If mokulis.Items.Count > 0 Then mokulis.SelectedIndex = 0
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmzenmoku.Click

@@ -55,13 +55,9 @@ Public Class calender
             L1.Items.RemoveAt(L1.SelectedIndex)
             ' Opened without append, so the file is truncated first.
             Dim s As StreamWriter = New StreamWriter(".\data\calender\siai.txt")
-            ' Rewrites the whole file in sorted list order. Other entries with identical text are
-            ' also left out of the file, but they stay listed until the next load.
+            ' Rewrites the whole file in sorted list order.
             For i = 0 To L1.Items.Count - 1
-                If L1.Items(i) = test Then
-                Else
-                    s.WriteLine(L1.Items(i))
-                End If
+                s.WriteLine(L1.Items(i))
             Next
             s.Close()
         End If
@@ -76,10 +72,7 @@ Public Class calender
             L2.Items.RemoveAt(L2.SelectedIndex)
             Dim s As StreamWriter = New StreamWriter(".\data\calender\sonota.txt")
             For i = 0 To L2.Items.Count - 1
-                If L2.Items(i) = test Then
-                Else
-                    s.WriteLine(L2.Items(i))
-                End If
+                s.WriteLine(L2.Items(i))
             Next
             s.Close()
         End If

@@ -15,9 +15,14 @@ Public Class nikki
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim sr As New StreamReader(".\data\nikki\" & ComboBox1.Text & ".txt")
-        readt.Text = sr.ReadToEnd()
-        sr.Close()
+        Try
+            Dim sr As New StreamReader(".\data\nikki\" & ComboBox1.Text & ".txt")
+            readt.Text = sr.ReadToEnd()
+            sr.Close()
+        Catch ex As Exception
+            readt.Text = ""
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button3.Click
@@ -33,7 +38,9 @@ Public Class nikki
 
 
             File.WriteAllLines(".\data\nikki\dai\" & day & dai(0) & ".txt", dai)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Saving the same date and title again overwrites the files without adding a second hi.txt
         ' line.

@@ -5,9 +5,10 @@ Public Class rec2
     Dim kazu As Int16
     ''' <summary>
     ''' The first correct press of a rally sets this, so later presses neither count as misses nor
-    ''' stop the clock. Case 4 clears it.
+    ''' stop the clock. Case 3 clears it with the spike cue, and Case 4 sets it again, so presses
+    ''' before the cue count for nothing.
     ''' </summary>
-    Dim lock As Boolean = False
+    Dim lock As Boolean = True
     Dim miss As Int16 = 0
 
     
@@ -33,6 +34,7 @@ Public Class rec2
                     Lsp.Text = "フェイント"
                 Else
                 End If
+                lock = False
                 Timer2.Enabled = True 'タイマー2ｵﾝ
                 Lsp.BackColor = Color.Gold  'ラベルスパイクの点灯
             Case 4
@@ -40,7 +42,7 @@ Public Class rec2
                 Lre.BackColor = Color.White : Lto.BackColor = Color.White : Lsp.BackColor = Color.White 'ラベルの色初期化
                 Lto.Text = "トス" : Lsp.Text = "スパイク"
                 ltime.Text += 1 'タイマー1
-                lock = False
+                lock = True
         End Select
 
         ' This check runs on every tick, so the drill stops right after the 25th Case 4.
@@ -155,7 +157,6 @@ Public Class rec2
         ' them before a focused button does.
         Select Case e.KeyCode
             Case 40
-                MsgBox("a")
                 If lock = False Then
                     If kazu <> 4 Then
                         miss += 1

@@ -29,6 +29,11 @@ Public Class DrillTests
                    Dim drill = Global.sports.My.MyProject.Forms.rec2
                    drill.Num1.Value = 100
                    drill.Timer2.Interval = 1
+                   Dim boxes As Integer = 0
+                   WhenModal(Sub(box)
+                                 boxes += 1
+                                 box.Close()
+                             End Sub)
                    drill.Button1.PerformClick()
 
                    PumpUntil(Function() drill.Timer2.Enabled, 5)
@@ -37,6 +42,7 @@ Public Class DrillTests
                    buttons.First(Function(b) b.Key <> spike).Value.PerformClick()
                    buttons(spike).PerformClick()
                    buttons.First(Function(b) b.Key <> spike).Value.PerformClick()
+                   GetType(Windows.Forms.Form).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(drill, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Down)})
 
                    PumpUntil(Function() drill.Panel4.Visible, 90)
                    Assert.Equal("25", drill.ltime.Text)
@@ -44,6 +50,7 @@ Public Class DrillTests
                    Assert.Equal("1", drill.Label7.Text)
                    Assert.Equal(CStr((500 - CInt(drill.time.Text)) / 25), drill.Label9.Text)
                    Assert.Equal("タイム" & drill.Label6.Text & "ミス1平均カットタイム" & drill.Label9.Text, drill.T.Text)
+                   Assert.Equal(0, boxes)
                End Sub)
     End Sub
 

@@ -28,6 +28,12 @@ Public Class PanelTests
                    main.mokulis.SelectedIndex = 0
                    main.Bmsakujyo.PerformClick()
                    Assert.Equal({"全国大会"}, main.mokulis.Items.Cast(Of String)())
+
+                   main.mokulis.SelectedIndex = 0
+                   main.Bmsakujyo.PerformClick()
+                   main.tuikiran.Text = ""
+                   main.Bmtuiki.PerformClick()
+                   Assert.Equal("毎日練習", main.tuikiran.Text)
                End Sub)
     End Sub
 

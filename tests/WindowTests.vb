@@ -43,6 +43,17 @@ Public Class WindowTests
                    diary.readb.PerformClick()
                    diary.ComboBox1.SelectedItem = entry
                    Assert.Equal("今日はよく動けた", diary.readt.Text.TrimEnd())
+
+                   ' A title with a slash cannot be saved, and a listed entry may have no file.
+                   diary.writeb.PerformClick()
+                   diary.TextBox1.Text = "1/2"
+                   Assert.NotEmpty(MessageOf(AddressOf diary.button3.PerformClick))
+                   Assert.Equal({entry}, Lines("data/nikki/hi.txt"))
+                   Assert.Equal(1, diary.ComboBox1.Items.Count)
+                   diary.readb.PerformClick()
+                   diary.ComboBox1.Items.Add("なし")
+                   Assert.NotEmpty(MessageOf(Sub() diary.ComboBox1.SelectedItem = "なし"))
+                   Assert.Equal("", diary.readt.Text)
                End Sub)
     End Sub
 
