@@ -50,8 +50,6 @@ Public Class calender
         If L1.SelectedIndex = -1 Then
             MsgBox("選択されていません")
         Else
-            Dim test As String
-            test = L1.Items(L1.SelectedIndex)
             L1.Items.RemoveAt(L1.SelectedIndex)
             ' Opened without append, so the file is truncated first.
             Dim s As StreamWriter = New StreamWriter(".\data\calender\siai.txt")
@@ -67,8 +65,6 @@ Public Class calender
         If L2.SelectedIndex = -1 Then
             MsgBox("選択されていません")
         Else
-            Dim test As String
-            test = L2.Items(L2.SelectedIndex)
             L2.Items.RemoveAt(L2.SelectedIndex)
             Dim s As StreamWriter = New StreamWriter(".\data\calender\sonota.txt")
             For i = 0 To L2.Items.Count - 1
