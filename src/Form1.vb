@@ -239,7 +239,7 @@ Public Class Form1
     ''' data.txt is overwritten with the current goal and note, while the goal is appended to both
     ''' mokulis and mokuhyou.txt.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmsettei.Click
+    Private Sub Bmsettei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmsettei.Click
         mokuhyou.Text = sinmoku.Text
         tuiki.Text = tuikiran.Text
         Dim kaki As New System.IO.StreamWriter(".\data\data.txt")
@@ -254,16 +254,16 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmtuiki.Click
+    Private Sub Bmtuiki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmtuiki.Click
         tuikiran.Text = tuiki.Text
         If mokulis.Items.Count > 0 Then mokulis.SelectedIndex = 0
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmzenmoku.Click
+    Private Sub Bmzenmoku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmzenmoku.Click
         sinmoku.Text = mokulis.Text
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmsakujyo.Click
+    Private Sub Bmsakujyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmsakujyo.Click
         Try
             ' With nothing selected, RemoveAt(-1) throws and the message is shown instead. The
             ' file changes only when the form closes or 編集 saves.
@@ -557,11 +557,11 @@ Public Class Form1
         calender.Show()
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         form2.Show()
     End Sub
 
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         rec2.Show()
     End Sub
 

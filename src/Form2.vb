@@ -87,7 +87,7 @@ Public Class form2
         End If
     End Sub
 
-    Private Sub receive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         P.Width = 120
         P.Height = 120
         P.Top = Me.Height / 2 - 100

@@ -4,7 +4,7 @@ Public Class help
 
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L1.SelectedIndexChanged
+    Private Sub L1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L1.SelectedIndexChanged
         Try
             ' The selected topic text is the file name, so each list item needs a matching .txt
             ' under data\help.
