@@ -32,7 +32,6 @@ Public Class rec2
                 kazu = Int(Rnd() * 4) + 3
                 If kazu = 4 Then
                     Lsp.Text = "フェイント"
-                Else
                 End If
                 lock = False
                 Timer2.Enabled = True 'タイマー2ｵﾝ
@@ -50,7 +49,7 @@ Public Class rec2
             Timer1.Enabled = False
             P.Width = 120 : P.Height = 120 : P.Top = Me.Height / 2 - 100 : P.Left = Me.Width / 2 - 60
             Label6.Text = time.Text
-            Label7.Text = CInt(miss)
+            Label7.Text = miss
             ' time can reach at most 25 × 20 = 500, so this is the average number of ticks left
             ' after the correct press. For example, time 200 gives (500 − 200) / 25 = 12.
             Label9.Text = (500 - time.Text) / 25
@@ -101,7 +100,7 @@ Public Class rec2
         End If
     End Sub
 
-    Private Sub receive_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rec2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         P.Width = 120 : P.Height = 120 : P.Top = Me.Height / 2 - 100 : P.Left = Me.Width / 2 - 60 'pictureboxの初期化
     End Sub
 
@@ -151,33 +150,32 @@ Public Class rec2
 
   
     
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub rec2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
-        ' Codes 37 to 40 are the left, up, right and down arrows. KeyPreview lets the form see
-        ' them before a focused button does.
+        ' KeyPreview lets the form see the arrow keys before a focused button does.
         Select Case e.KeyCode
-            Case 40
+            Case Windows.Forms.Keys.Down
                 If lock = False Then
                     If kazu <> 4 Then
                         miss += 1
                     Else : lock = True
                     End If
                 End If
-            Case 38
+            Case Windows.Forms.Keys.Up
                 If lock = False Then
                     If kazu <> 6 Then
                         miss += 1
                     Else : lock = True
                     End If
                 End If
-            Case 39
+            Case Windows.Forms.Keys.Right
                 If lock = False Then
                     If kazu <> 5 Then
                         miss += 1
                     Else : lock = True
                     End If
                 End If
-            Case 37
+            Case Windows.Forms.Keys.Left
                 If lock = False Then
                     If kazu <> 3 Then
                         miss += 1
